@@ -1,0 +1,29 @@
+namespace LanroLio {
+/// <summary>
+/// Hidden IUnknown-based sketch point enumerator; member order mirrors the native vtable and must
+/// stay fixed.
+/// </summary>
+[System.Runtime.InteropServices.ComImport()]
+[System.Runtime.InteropServices.TypeLibType((short)272)]
+[System.Runtime.InteropServices.InterfaceType((short)1)]
+[System.Runtime.InteropServices.Guid("83A33DCD-27C5-11CE-BFD4-00400513BB57")]
+public interface IEnumSketchPoints {
+    /// <summary>
+    /// Rgelt is marshalled as one interface reference; PceltFetched reports how many points were
+    /// actually returned.
+    /// </summary>
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void Next([System.Runtime.InteropServices.In] int Celt, [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] out SketchPoint Rgelt, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref int PceltFetched);
+
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void Skip([System.Runtime.InteropServices.In] int Celt);
+
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void Reset();
+
+    /// <summary>
+    /// Clone yields a separate enumerator over the same points.
+    /// </summary>
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void Clone([System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] out EnumSketchPoints Ppenum);
+}}
