@@ -109,6 +109,68 @@ namespace PDMWorks
     [ComImport()]
     public interface IPDMWDocument
     {
+        [DispId(1)]
+        string Project
+        {
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispId(1)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+        
+        [DispId(2)]
+        string Name
+        {
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispId(2)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+        
+        [DispId(3)]
+        string Revision
+        {
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispId(3)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+        
+        [DispId(4)]
+        string Owner
+        {
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispId(4)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+        
+        [DispId(5)]
+        DateTime DateModified
+        {
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispId(5)]
+            get;
+        }
+        
+        [DispId(6)]
+        string Description
+        {
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispId(6)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+        
+        [DispId(7)]
+        string Number
+        {
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispId(7)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+        
         /// <summary>
         /// The empty default for saveDir makes the directory optional for callers; the integer
         /// result is the status code reported by the vault.
@@ -396,6 +458,196 @@ namespace PDMWorks
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalTypeRef=typeof(System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler))]
         [DispId(-4)]
         new System.Collections.IEnumerator GetEnumerator();
+    }
+
+    /// <summary>
+    /// PDMWConnectionEvents
+    /// </summary>
+    [TypeLibType(((short)(4096)))]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [Guid("FE083559-3749-4D20-96F4-A722CBCD4581")]
+    [ComImport()]
+    public interface _IPDMWConnectionEvents
+    {
+    }
+
+    /// <summary>
+    /// The managed side of the connection's events: hooking one up goes through the event
+    /// provider, which advises a sink on the connection point of _IPDMWConnectionEvents.
+    /// </summary>
+    [ComEventInterface(typeof(_IPDMWConnectionEvents), typeof(_IPDMWConnectionEvents_EventProvider))]
+    [TypeLibType(((short)(16)))]
+    [ComVisible(false)]
+    public interface _IPDMWConnectionEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// PDMWConnection
+    /// </summary>
+    [TypeLibType(((short)(4160)))]
+    [Guid("B3D694B4-6B22-4503-ACAB-CD2FA715F69C")]
+    [ComImport()]
+    public interface IPDMWConnection
+    {
+        /// <summary>
+        /// Signs in to the vault server at server:port.
+        /// </summary>
+        [MethodImplAttribute(MethodImplOptions.InternalCall)]
+        [DispId(1)]
+        void Login([In] [MarshalAs(UnmanagedType.BStr)] string userName, [In] [MarshalAs(UnmanagedType.BStr)] string password, [In] [MarshalAs(UnmanagedType.BStr)] string server, [In] int port, [In] int timeout);
+        
+        /// <summary>
+        /// Returns null when the vault holds no document of that name.
+        /// </summary>
+        [MethodImplAttribute(MethodImplOptions.InternalCall)]
+        [return: MarshalAs(UnmanagedType.Interface)]
+        [DispId(2)]
+        PDMWDocument GetSpecificDocument([In] [MarshalAs(UnmanagedType.BStr)] string Name, [In] [MarshalAs(UnmanagedType.BStr)] string project);
+        
+        [MethodImplAttribute(MethodImplOptions.InternalCall)]
+        [DispId(3)]
+        void Logout();
+    }
+
+    /// <summary>
+    /// PDMWConnection
+    /// </summary>
+    [Guid("B3D694B4-6B22-4503-ACAB-CD2FA715F69C")]
+    [CoClass(typeof(PDMWConnectionClass))]
+    [ComImport()]
+    public interface PDMWConnection : IPDMWConnection, _IPDMWConnectionEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// Returned by IPDMWProperties.Add; no member of it is used here.
+    /// </summary>
+    [TypeLibType(((short)(4160)))]
+    [Guid("D910CF25-8B73-4962-932D-D15F8FAF6BE4")]
+    [ComImport()]
+    public interface PDMWProperty
+    {
+    }
+
+    /// <summary>
+    /// PDMWConfigurations
+    /// </summary>
+    [Guid("FEE3369F-0B38-426C-8556-C946E15420CE")]
+    [CoClass(typeof(PDMWConfigurationsClass))]
+    [ComImport()]
+    public interface PDMWConfigurations : IPDMWConfigurations
+    {
+    }
+
+    /// <summary>
+    /// PDMWDocument
+    /// </summary>
+    [Guid("F888949D-210C-4801-8A97-1464E73DFC9B")]
+    [CoClass(typeof(PDMWDocumentClass))]
+    [ComImport()]
+    public interface PDMWDocument : IPDMWDocument
+    {
+    }
+
+    /// <summary>
+    /// PDMWDocumentNotes
+    /// </summary>
+    [Guid("70760972-EB48-447A-A994-7E6CD030EEB7")]
+    [CoClass(typeof(PDMWDocumentNotesClass))]
+    [ComImport()]
+    public interface PDMWDocumentNotes : IPDMWDocumentNotes
+    {
+    }
+
+    /// <summary>
+    /// PDMWDocuments
+    /// </summary>
+    [Guid("13707DCF-5700-4EE4-95B3-462BA796E626")]
+    [CoClass(typeof(PDMWDocumentsClass))]
+    [ComImport()]
+    public interface PDMWDocuments : IPDMWDocuments
+    {
+    }
+
+    /// <summary>
+    /// PDMWGroup
+    /// </summary>
+    [Guid("F095A969-DC5C-45F6-B5DD-E8DB1519E1B9")]
+    [CoClass(typeof(PDMWGroupClass))]
+    [ComImport()]
+    public interface PDMWGroup : IPDMWGroup
+    {
+    }
+
+    /// <summary>
+    /// PDMWGroups
+    /// </summary>
+    [Guid("BADFED23-0DD4-47F5-8E94-191203C6C751")]
+    [CoClass(typeof(PDMWGroupsClass))]
+    [ComImport()]
+    public interface PDMWGroups : IPDMWGroups
+    {
+    }
+
+    /// <summary>
+    /// PDMWLinks
+    /// </summary>
+    [Guid("1D17A1DC-6F01-423D-9FFA-58231E136544")]
+    [CoClass(typeof(PDMWLinksClass))]
+    [ComImport()]
+    public interface PDMWLinks : IPDMWLinks
+    {
+    }
+
+    /// <summary>
+    /// PDMWProject
+    /// </summary>
+    [Guid("C3285C5C-B279-4EBF-9086-2C205F5AAE7B")]
+    [CoClass(typeof(PDMWProjectClass))]
+    [ComImport()]
+    public interface PDMWProject : IPDMWProject
+    {
+    }
+
+    /// <summary>
+    /// PDMWProjects
+    /// </summary>
+    [Guid("B41399E3-67C8-4F15-9166-5B4230445E43")]
+    [CoClass(typeof(PDMWProjectsClass))]
+    [ComImport()]
+    public interface PDMWProjects : IPDMWProjects
+    {
+    }
+
+    /// <summary>
+    /// PDMWProperties
+    /// </summary>
+    [Guid("DBE4032F-4476-4BF6-9E78-696E2C69B30F")]
+    [CoClass(typeof(PDMWPropertiesClass))]
+    [ComImport()]
+    public interface PDMWProperties : IPDMWProperties
+    {
+    }
+
+    /// <summary>
+    /// PDMWSearchCriteria
+    /// </summary>
+    [Guid("49D5C947-40C2-4B85-B72C-99C4360B1413")]
+    [CoClass(typeof(PDMWSearchCriteriaClass))]
+    [ComImport()]
+    public interface PDMWSearchCriteria : IPDMWSearchCriteria
+    {
+    }
+
+    /// <summary>
+    /// PDMWSearchResults
+    /// </summary>
+    [Guid("4E10156C-862A-47FE-BD9E-7BD6CDC0E4D7")]
+    [CoClass(typeof(PDMWSearchResultsClass))]
+    [ComImport()]
+    public interface PDMWSearchResults : IPDMWSearchResults
+    {
     }
 
     /// <summary>

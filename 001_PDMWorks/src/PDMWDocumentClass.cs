@@ -11,6 +11,27 @@ namespace PDMWorks
 	[ComImport, ClassInterface(ClassInterfaceType.None), Guid("7155581A-15F0-4C40-BC9B-5EDAEE3DA55C")]
 	public class PDMWDocumentClass : IPDMWDocument, PDMWDocument
 	{
+		[DispId(1)]
+		public virtual extern string Project { [MethodImpl(MethodImplOptions.InternalCall), DispId(1)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+
+		[DispId(2)]
+		public virtual extern string Name { [MethodImpl(MethodImplOptions.InternalCall), DispId(2)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+
+		[DispId(3)]
+		public virtual extern string Revision { [MethodImpl(MethodImplOptions.InternalCall), DispId(3)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+
+		[DispId(4)]
+		public virtual extern string Owner { [MethodImpl(MethodImplOptions.InternalCall), DispId(4)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+
+		[DispId(5)]
+		public virtual extern DateTime DateModified { [MethodImpl(MethodImplOptions.InternalCall), DispId(5)] get; }
+
+		[DispId(6)]
+		public virtual extern string Description { [MethodImpl(MethodImplOptions.InternalCall), DispId(6)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+
+		[DispId(7)]
+		public virtual extern string Number { [MethodImpl(MethodImplOptions.InternalCall), DispId(7)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+
 		/// <summary>
 		/// An omitted directory passes an empty string to the native call.
 		/// </summary>

@@ -38,6 +38,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumCoEdges Ppenum);
   }
+
+  [Guid("7A28FFE2-496B-4AA6-86A0-E38F092AB4AC")]
+  [CoClass(typeof(EnumCoEdgesClass))]
+  [ComImport]
+  public interface EnumCoEdges : IEnumCoEdges
+  {
+  }
   #endregion
 
   #region Enum EnumComponents2Class
@@ -76,6 +83,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumComponents2 Ppenum);
   }
+
+  [Guid("F6804D12-B73A-49AF-81C6-05BABB58B812")]
+  [CoClass(typeof(EnumComponents2Class))]
+  [ComImport]
+  public interface EnumComponents2 : IEnumComponents2
+  {
+  }
   #endregion
 
   #region Enum EnumComponentsClass
@@ -102,6 +116,13 @@ namespace LanroLio
 
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumComponents Ppenum);
+  }
+
+  [Guid("433D08B9-79EE-40A9-9C0F-A9CC5CC93FC4")]
+  [CoClass(typeof(EnumComponentsClass))]
+  [ComImport]
+  public interface EnumComponents : IEnumComponents
+  {
   }
   #endregion
 
@@ -130,6 +151,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumCurves Ppenum);
   }
+
+  [Guid("5B57E3BC-7139-11D3-AEA2-00C04F683CBA")]
+  [CoClass(typeof(EnumCurvesClass))]
+  [ComImport]
+  public interface EnumCurves : IEnumCurves
+  {
+  }
   #endregion
 
   #region Enum EnumDisplayDimensionsClass
@@ -152,6 +180,13 @@ namespace LanroLio
 
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumDisplayDimensions Ppenum);
+  }
+
+  [Guid("83A33DAB-27C5-11CE-BFD4-00400513BB57")]
+  [CoClass(typeof(EnumDisplayDimensionsClass))]
+  [ComImport]
+  public interface EnumDisplayDimensions : IEnumDisplayDimensions
+  {
   }
   #endregion
 
@@ -180,6 +215,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumDocuments2 Ppenum);
   }
+
+  [Guid("76D82D71-339A-4D1C-91A1-F6AC0CF9B625")]
+  [CoClass(typeof(EnumDocuments2Class))]
+  [ComImport]
+  public interface EnumDocuments2 : IEnumDocuments2
+  {
+  }
   #endregion
 
   #region Enum EnumDocumentsClass
@@ -202,6 +244,13 @@ namespace LanroLio
 
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumDocuments Ppenum);
+  }
+
+  [Guid("83A33DB3-27C5-11CE-BFD4-00400513BB57")]
+  [CoClass(typeof(EnumDocumentsClass))]
+  [ComImport]
+  public interface EnumDocuments : IEnumDocuments
+  {
   }
   #endregion
 
@@ -230,6 +279,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumDrSections Ppenum);
   }
+
+  [Guid("585A6A15-E95B-11D3-AEBC-00C04F603FAF")]
+  [CoClass(typeof(EnumDrSectionsClass))]
+  [ComImport]
+  public interface EnumDrSections : IEnumDrSections
+  {
+  }
   #endregion
 
   #region Enum EnumEdgesClass
@@ -252,6 +308,13 @@ namespace LanroLio
 
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumEdges Ppenum);
+  }
+
+  [Guid("83A33D5F-27C5-11CE-BFD4-00400513BB57")]
+  [CoClass(typeof(EnumEdgesClass))]
+  [ComImport]
+  public interface EnumEdges : IEnumEdges
+  {
   }
   #endregion
 
@@ -281,6 +344,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumFaces2 Ppenum);
   }
+
+  [Guid("61ECFF18-AC2C-405E-B9B8-30D85FDB5087")]
+  [CoClass(typeof(EnumFaces2Class))]
+  [ComImport]
+  public interface EnumFaces2 : IEnumFaces2
+  {
+  }
   #endregion
 
   #region Enum EnumFacesClass
@@ -303,6 +373,13 @@ namespace LanroLio
 
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumFaces Ppenum);
+  }
+
+  [Guid("83A33D5B-27C5-11CE-BFD4-00400513BB57")]
+  [CoClass(typeof(EnumFacesClass))]
+  [ComImport]
+  public interface EnumFaces : IEnumFaces
+  {
   }
   #endregion
 
@@ -327,6 +404,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumLoops2 Ppenum);
   }
+
+  [Guid("9A6AD388-3FC9-48DE-BFA5-B8953433AB36")]
+  [CoClass(typeof(EnumLoops2Class))]
+  [ComImport]
+  public interface EnumLoops2 : IEnumLoops2
+  {
+  }
   #endregion
 
   #region Enum EnumLoopsClass
@@ -349,6 +433,13 @@ namespace LanroLio
 
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumLoops Ppenum);
+  }
+
+  [Guid("83A33D5D-27C5-11CE-BFD4-00400513BB57")]
+  [CoClass(typeof(EnumLoopsClass))]
+  [ComImport]
+  public interface EnumLoops : IEnumLoops
+  {
   }
   #endregion
 
@@ -378,6 +469,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumModelViews Ppenum);
   }
+
+  [Guid("83A33DB1-27C5-11CE-BFD4-00400513BB57")]
+  [CoClass(typeof(EnumModelViewsClass))]
+  [ComImport]
+  public interface EnumModelViews : IEnumModelViews
+  {
+  }
   #endregion
 
   #region Enum EnumSketchHatchesClass
@@ -400,6 +498,13 @@ namespace LanroLio
 
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumSketchHatches Ppenum);
+  }
+
+  [Guid("54729B8E-4086-11D3-AE9B-00C04F683CBA")]
+  [CoClass(typeof(EnumSketchHatchesClass))]
+  [ComImport]
+  public interface EnumSketchHatches : IEnumSketchHatches
+  {
   }
   #endregion
 
@@ -428,6 +533,13 @@ namespace LanroLio
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumSketchPoints Ppenum);
   }
+
+  [Guid("83A33DCD-27C5-11CE-BFD4-00400513BB57")]
+  [CoClass(typeof(EnumSketchPointsClass))]
+  [ComImport]
+  public interface EnumSketchPoints : IEnumSketchPoints
+  {
+  }
   #endregion
 
   #region Enum EnumSketchSegmentsClass
@@ -454,6 +566,142 @@ namespace LanroLio
     /// </summary>
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void Clone([MarshalAsAttribute(UnmanagedType.Interface), Out] out EnumSketchSegments Ppenum);
+  }
+
+  [Guid("83A33DCF-27C5-11CE-BFD4-00400513BB57")]
+  [CoClass(typeof(EnumSketchSegmentsClass))]
+  [ComImport]
+  public interface EnumSketchSegments : IEnumSketchSegments
+  {
+  }
+  #endregion
+
+  #region Types only passed or returned
+  // No member of these is called from here, so they are declared without any.
+  [Guid("E491666F-B4C4-4C07-A65C-0D913683857B")]
+  [ComImport]
+  public interface CoEdge
+  {
+  }
+
+  [Guid("DC17CD93-8213-4DAE-A346-7C4D1DA5EA6B")]
+  [ComImport]
+  public interface Component
+  {
+  }
+
+  [Guid("67F44C6D-1BD7-4285-9EF1-B9B003BD348F")]
+  [ComImport]
+  public interface Component2
+  {
+  }
+
+  [Guid("E176513D-507D-45FC-859F-9B4EDA94C0CE")]
+  [ComImport]
+  public interface Curve
+  {
+  }
+
+  [Guid("9B008587-2681-4079-ABBB-2DD79BFC700F")]
+  [ComImport]
+  public interface DisplayDimension
+  {
+  }
+
+  [Guid("EC42DA54-222A-4609-A4A9-31ED0D58C367")]
+  [ComImport]
+  public interface DrSection
+  {
+  }
+
+  [Guid("633FFB55-A77E-4F3C-A978-64C39E884230")]
+  [ComImport]
+  public interface Edge
+  {
+  }
+
+  [Guid("1E6B85EB-D4F0-45CF-A057-AD440CBB59A9")]
+  [ComImport]
+  public interface Face
+  {
+  }
+
+  [Guid("CB0B34C3-9B6C-46E2-8105-546EBC29B3A3")]
+  [ComImport]
+  public interface Face2
+  {
+  }
+
+  [Guid("6BEAFBD1-4BC3-45CE-B453-096C1D0950C6")]
+  [ComImport]
+  public interface Feature
+  {
+  }
+
+  [Guid("A01484D7-FB37-40F2-B060-CBBAC0F8FB58")]
+  [ComImport]
+  public interface Loop
+  {
+  }
+
+  [Guid("AABF937F-B070-4352-9642-8E1F8F7878E6")]
+  [ComImport]
+  public interface Loop2
+  {
+  }
+
+  [Guid("DAC16360-AF03-4A43-BCAB-506881E23A3D")]
+  [ComImport]
+  public interface MathPoint
+  {
+  }
+
+  [Guid("8FF74794-CE1E-4965-B153-D6778394F1B3")]
+  [ComImport]
+  public interface ModelDoc
+  {
+  }
+
+  [Guid("79AAA234-9D19-456B-B2EE-AD636045B44C")]
+  [ComImport]
+  public interface ModelDoc2
+  {
+  }
+
+  [Guid("3547EDF2-2E07-4AD2-861C-74E14FAD68A9")]
+  [ComImport]
+  public interface ModelView
+  {
+  }
+
+  [Guid("D5DA7797-45E7-4671-B4B4-2F7DEE721778")]
+  [ComImport]
+  public interface Note
+  {
+  }
+
+  [Guid("ED639A3A-24A9-4B4B-AB63-4AAB7709B59C")]
+  [ComImport]
+  public interface Sheet
+  {
+  }
+
+  [Guid("456A5367-D968-4B06-B1FB-A6197BFF5078")]
+  [ComImport]
+  public interface SketchHatch
+  {
+  }
+
+  [Guid("397CA912-7A5A-4281-962E-53A4851070C6")]
+  [ComImport]
+  public interface SketchPoint
+  {
+  }
+
+  [Guid("C41A1D75-7C1D-4D4C-9F45-DC61D4C37CF7")]
+  [ComImport]
+  public interface SketchSegment
+  {
   }
   #endregion
 }

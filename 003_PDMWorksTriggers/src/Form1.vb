@@ -66,6 +66,7 @@ Public Class Form1
         Select Case Strigger
             Case ""
             Case "checkin"
+                QueryTheVaultUpdateTheDatabase(Sdocument)
         End Select
 
     End Sub
