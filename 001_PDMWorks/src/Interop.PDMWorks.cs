@@ -78,7 +78,7 @@ namespace PDMWorks
             // Dispose runs the finalizer logic itself and then suppresses it, so cleanup of the
             // connection happens once, at Dispose time, and the garbage collector does not repeat
             // it.
-            this.Finalize();
+            this.UnadviseSinks();
             System.GC.SuppressFinalize(this);
         }
     }

@@ -6,8 +6,7 @@ namespace PDMWorks
 		/// Unadvises every sink from the connection point with the cookie it was advised with. Before
 		/// Init has run there is no connection point and no sink, so there is nothing to undo.
 		/// </summary>
-#pragma warning disable 0465
-		public void Finalize()
+		void UnadviseSinks()
 		{
 			if (this.m_ConnectionPoint == null)
 			{
@@ -18,6 +17,10 @@ namespace PDMWorks
 				this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
 			}
 		}
-#pragma warning restore 0465
+
+		~_IPDMWConnectionEvents_EventProvider()
+		{
+			this.UnadviseSinks();
+		}
 	}
 }

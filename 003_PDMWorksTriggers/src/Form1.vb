@@ -84,22 +84,25 @@ Public Class Form1
 
         rs.Open("Select * from Documents ", ADOcon, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
-        ' When the vault has no such file, no row is added, but both connections are still closed.
-        If Not Qdoc Is Nothing Then
-            rs.AddNew()
-            ' change this to include all the fields for your database
-            rs.Fields("Project").Value = Qdoc.Project
-            rs.Fields("FileName").Value = Qdoc.Name
-            rs.Fields("Revision").Value = Qdoc.Revision
-            rs.Fields("Owner").Value = Qdoc.Owner
-            rs.Fields("Modified").Value = Qdoc.DateModified
-            rs.Fields("Description").Value = Qdoc.Description
-            rs.Fields("FileNumber").Value = Qdoc.Number
-            rs.Update()
-        End If
-        rs.Close()
-        ADOcon.Close()
-        Qvault.Logout()
+        Try
+            ' When the vault has no such file, no row is added, but both connections are still closed.
+            If Not Qdoc Is Nothing Then
+                rs.AddNew()
+                ' change this to include all the fields for your database
+                rs.Fields("Project").Value = Qdoc.Project
+                rs.Fields("FileName").Value = Qdoc.Name
+                rs.Fields("Revision").Value = Qdoc.Revision
+                rs.Fields("Owner").Value = Qdoc.Owner
+                rs.Fields("Modified").Value = Qdoc.DateModified
+                rs.Fields("Description").Value = Qdoc.Description
+                rs.Fields("FileNumber").Value = Qdoc.Number
+                rs.Update()
+            End If
+        Finally
+            rs.Close()
+            ADOcon.Close()
+            Qvault.Logout()
+        End Try
 
     End Sub
 
