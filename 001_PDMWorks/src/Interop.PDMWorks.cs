@@ -64,7 +64,7 @@ namespace PDMWorks
             // FindConnectionPoint fails if the container does not support the requested events
             // interface, so m_ConnectionPoint is only assigned when the source exposes these
             // connection events.
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(pConnectionPoint));
+            this.m_ConnectionPoint = pConnectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public _IPDMWConnectionEvents_EventProvider(object container)
