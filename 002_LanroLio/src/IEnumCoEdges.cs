@@ -5,7 +5,7 @@ namespace LanroLio {
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
 [System.Runtime.InteropServices.TypeLibType((short)272)]
-[System.Runtime.InteropServices.InterfaceType((short)1)]
+[System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIUnknown)]
 [System.Runtime.InteropServices.Guid("7A28FFE2-496B-4AA6-86A0-E38F092AB4AC")]
 public interface IEnumCoEdges {
     /// <summary>

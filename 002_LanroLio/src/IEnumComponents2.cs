@@ -5,7 +5,7 @@ namespace LanroLio {
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
 [System.Runtime.InteropServices.TypeLibType((short)272)]
-[System.Runtime.InteropServices.InterfaceType((short)1)]
+[System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIUnknown)]
 [System.Runtime.InteropServices.Guid("F6804D12-B73A-49AF-81C6-05BABB58B812")]
 public interface IEnumComponents2 {
     /// <summary>

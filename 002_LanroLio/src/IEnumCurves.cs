@@ -5,7 +5,7 @@ namespace LanroLio {
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
 [System.Runtime.InteropServices.TypeLibType((short)272)]
-[System.Runtime.InteropServices.InterfaceType((short)1)]
+[System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIUnknown)]
 [System.Runtime.InteropServices.Guid("5B57E3BC-7139-11D3-AEA2-00C04F683CBA")]
 public interface IEnumCurves {
     /// <summary>

@@ -5,7 +5,7 @@ namespace LanroLio {
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
 [System.Runtime.InteropServices.TypeLibType((short)272)]
-[System.Runtime.InteropServices.InterfaceType((short)1)]
+[System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIUnknown)]
 [System.Runtime.InteropServices.Guid("83A33DAB-27C5-11CE-BFD4-00400513BB57")]
 public interface IEnumDisplayDimensions {
     /// <summary>

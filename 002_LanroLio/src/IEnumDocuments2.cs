@@ -5,7 +5,7 @@ namespace LanroLio {
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
 [System.Runtime.InteropServices.TypeLibType((short)272)]
-[System.Runtime.InteropServices.InterfaceType((short)1)]
+[System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIUnknown)]
 [System.Runtime.InteropServices.Guid("76D82D71-339A-4D1C-91A1-F6AC0CF9B625")]
 public interface IEnumDocuments2 {
     /// <summary>

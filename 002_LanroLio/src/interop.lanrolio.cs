@@ -7,7 +7,7 @@ namespace LanroLio
   // CoClass: EnumCoEdgesClass
   [TypeLibType((short)2)]
   [Guid("83A33D62-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumCoEdgesClass : IEnumCoEdges, EnumCoEdges
   {
@@ -51,7 +51,7 @@ namespace LanroLio
   // CoClass: EnumComponents2Class
   [TypeLibType((short)2)]
   [Guid("FD27DA22-03E0-4DB9-82DA-FCF94B11A2FE")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumComponents2Class : IEnumComponents2, EnumComponents2
   {
@@ -96,7 +96,7 @@ namespace LanroLio
   // CoClass: EnumComponentsClass
   [TypeLibType((short)18)]
   [Guid("51EFB945-D449-11D3-AEBE-00C04F683CBA")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumComponentsClass : IEnumComponents, EnumComponents
   {
@@ -130,7 +130,7 @@ namespace LanroLio
   // CoClass: EnumCurvesClass
   [TypeLibType((short)2)]
   [Guid("5B57E3BD-7139-11D3-AEA2-00C04F683CBA")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumCurvesClass : IEnumCurves, EnumCurves
   {
@@ -164,7 +164,7 @@ namespace LanroLio
   // CoClass: EnumDisplayDimensionsClass
   [TypeLibType((short)2)]
   [Guid("83A33DAC-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumDisplayDimensionsClass : IEnumDisplayDimensions, EnumDisplayDimensions
   {
@@ -194,7 +194,7 @@ namespace LanroLio
   // CoClass: EnumDocuments2Class
   [TypeLibType((short)2)]
   [Guid("FCE9FE1B-A6B2-4AB9-817D-D49F14E7F783")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumDocuments2Class : IEnumDocuments2, EnumDocuments2
   {
@@ -228,7 +228,7 @@ namespace LanroLio
   // CoClass: EnumDocumentsClass
   [TypeLibType((short)18)]
   [Guid("83A33DB4-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumDocumentsClass : IEnumDocuments, EnumDocuments
   {
@@ -258,7 +258,7 @@ namespace LanroLio
   // CoClass: EnumDrSectionsClass
   [TypeLibType((short)2)]
   [Guid("585A6A16-E95B-11D3-AEBC-00C04F603FAF")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumDrSectionsClass : IEnumDrSections, EnumDrSections
   {
@@ -292,7 +292,7 @@ namespace LanroLio
   // CoClass: EnumEdgesClass
   [TypeLibType((short)2)]
   [Guid("83A33D60-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumEdgesClass : IEnumEdges, EnumEdges
   {
@@ -322,7 +322,7 @@ namespace LanroLio
   // CoClass: EnumFaces2Class
   [TypeLibType((short)2)]
   [Guid("5F269D24-E7A6-45B4-8850-15983215B0FE")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumFaces2Class : IEnumFaces2, EnumFaces2
   {
@@ -357,7 +357,7 @@ namespace LanroLio
   // CoClass: EnumFacesClass
   [TypeLibType((short)18)]
   [Guid("83A33D5C-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumFacesClass : IEnumFaces, EnumFaces
   {
@@ -387,7 +387,7 @@ namespace LanroLio
   // CoClass: EnumLoops2Class
   [TypeLibType((short)2)]
   [Guid("BAA5C9A5-CCE2-44D7-979A-88C1720F82AA")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumLoops2Class : IEnumLoops2, EnumLoops2
   {
@@ -417,7 +417,7 @@ namespace LanroLio
   // CoClass: EnumLoopsClass
   [TypeLibType((short)18)]
   [Guid("83A33D5E-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumLoopsClass : IEnumLoops, EnumLoops
   {
@@ -447,7 +447,7 @@ namespace LanroLio
   // CoClass: EnumModelViewsClass
   [TypeLibType((short)2)]
   [Guid("83A33DB2-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumModelViewsClass : IEnumModelViews, EnumModelViews
   {
@@ -482,7 +482,7 @@ namespace LanroLio
   // CoClass: EnumSketchHatchesClass
   [TypeLibType((short)2)]
   [Guid("54729B8F-4086-11D3-AE9B-00C04F683CBA")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumSketchHatchesClass : IEnumSketchHatches, EnumSketchHatches
   {
@@ -512,7 +512,7 @@ namespace LanroLio
   // CoClass: EnumSketchPointsClass
   [TypeLibType((short)2)]
   [Guid("83A33DCE-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumSketchPointsClass : IEnumSketchPoints, EnumSketchPoints
   {
@@ -546,7 +546,7 @@ namespace LanroLio
   // CoClass: EnumSketchSegmentsClass
   [TypeLibType((short)2)]
   [Guid("83A33DF0-27C5-11CE-BFD4-00400513BB57")]
-  [ClassInterface((short)0)]
+  [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
   public class EnumSketchSegmentsClass : IEnumSketchSegments, EnumSketchSegments
   {
