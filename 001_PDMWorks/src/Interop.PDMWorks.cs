@@ -86,7 +86,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWConfigurations
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("FEE3369F-0B38-426C-8556-C946E15420CE")]
     [ComImport()]
     public interface IPDMWConfigurations : System.Collections.IEnumerable
@@ -104,7 +104,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWDocument
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("F888949D-210C-4801-8A97-1464E73DFC9B")]
     [ComImport()]
     public interface IPDMWDocument
@@ -238,7 +238,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWDocumentNotes
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("70760972-EB48-447A-A994-7E6CD030EEB7")]
     [ComImport()]
     public interface IPDMWDocumentNotes : System.Collections.IEnumerable
@@ -252,7 +252,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWDocuments
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("13707DCF-5700-4EE4-95B3-462BA796E626")]
     [ComImport()]
     public interface IPDMWDocuments : System.Collections.IEnumerable
@@ -266,7 +266,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWGroup
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("F095A969-DC5C-45F6-B5DD-E8DB1519E1B9")]
     [ComImport()]
     public interface IPDMWGroup
@@ -283,7 +283,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWGroups
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("BADFED23-0DD4-47F5-8E94-191203C6C751")]
     [ComImport()]
     public interface IPDMWGroups : System.Collections.IEnumerable
@@ -297,7 +297,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWLinks
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("1D17A1DC-6F01-423D-9FFA-58231E136544")]
     [ComImport()]
     public interface IPDMWLinks : System.Collections.IEnumerable
@@ -311,7 +311,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWProject
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("C3285C5C-B279-4EBF-9086-2C205F5AAE7B")]
     [ComImport()]
     public interface IPDMWProject
@@ -353,7 +353,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWProjects
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("B41399E3-67C8-4F15-9166-5B4230445E43")]
     [ComImport()]
     public interface IPDMWProjects : System.Collections.IEnumerable
@@ -367,7 +367,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWProperties
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("DBE4032F-4476-4BF6-9E78-696E2C69B30F")]
     [ComImport()]
     public interface IPDMWProperties : System.Collections.IEnumerable
@@ -394,7 +394,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWSearchCriteria
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("49D5C947-40C2-4B85-B72C-99C4360B1413")]
     [ComImport()]
     public interface IPDMWSearchCriteria
@@ -435,7 +435,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWSearchResults
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("4E10156C-862A-47FE-BD9E-7BD6CDC0E4D7")]
     [ComImport()]
     public interface IPDMWSearchResults : System.Collections.IEnumerable
@@ -449,7 +449,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWUsers
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("B0E3D35F-DF25-41D9-B258-090FC5411EBB")]
     [ComImport()]
     public interface IPDMWUsers : System.Collections.IEnumerable
@@ -463,7 +463,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWConnectionEvents
     /// </summary>
-    [TypeLibType(((short)(4096)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [Guid("FE083559-3749-4D20-96F4-A722CBCD4581")]
     [ComImport()]
@@ -476,7 +476,7 @@ namespace PDMWorks
     /// provider, which advises a sink on the connection point of _IPDMWConnectionEvents.
     /// </summary>
     [ComEventInterface(typeof(_IPDMWConnectionEvents), typeof(_IPDMWConnectionEvents_EventProvider))]
-    [TypeLibType(((short)(16)))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComVisible(false)]
     public interface _IPDMWConnectionEvents_Event
     {
@@ -485,7 +485,7 @@ namespace PDMWorks
     /// <summary>
     /// PDMWConnection
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("B3D694B4-6B22-4503-ACAB-CD2FA715F69C")]
     [ComImport()]
     public interface IPDMWConnection
@@ -523,7 +523,7 @@ namespace PDMWorks
     /// <summary>
     /// Returned by IPDMWProperties.Add; no member of it is used here.
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("D910CF25-8B73-4962-932D-D15F8FAF6BE4")]
     [ComImport()]
     public interface PDMWProperty

@@ -4,7 +4,7 @@ namespace LanroLio {
 /// their order.
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
-[System.Runtime.InteropServices.TypeLibType((short)272)]
+[System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FOleAutomation | System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
 [System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIUnknown)]
 [System.Runtime.InteropServices.Guid("7A28FFE2-496B-4AA6-86A0-E38F092AB4AC")]
 public interface IEnumCoEdges {

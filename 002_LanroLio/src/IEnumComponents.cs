@@ -4,7 +4,7 @@ namespace LanroLio {
 /// their order.
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
-[System.Runtime.InteropServices.TypeLibType((short)272)]
+[System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FOleAutomation | System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
 [System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIUnknown)]
 [System.Runtime.InteropServices.Guid("433D08B9-79EE-40A9-9C0F-A9CC5CC93FC4")]
 public interface IEnumComponents {

@@ -4,7 +4,7 @@ namespace LanroLio {
 /// match the native vtable, so reordering, inserting or removing members breaks every call.
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
-[System.Runtime.InteropServices.TypeLibType((short)272)]
+[System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FOleAutomation | System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
 [System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIUnknown)]
 [System.Runtime.InteropServices.Guid("F6804D12-B73A-49AF-81C6-05BABB58B812")]
 public interface IEnumComponents2 {

@@ -5,7 +5,7 @@ namespace LanroLio {
 /// kind of caller.
 /// </summary>
 [System.Runtime.InteropServices.ComImport()]
-[System.Runtime.InteropServices.TypeLibType((short)4176)]
+[System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual | System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
 [System.Runtime.InteropServices.Guid("02272CE8-FE52-4B94-B120-6D1826FDBE32")]
 public interface IEquationMgr {
     /// <summary>

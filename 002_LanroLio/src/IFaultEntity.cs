@@ -8,7 +8,7 @@ namespace LanroLio
     /// COM import of the application's interface; the Guid must match its type library exactly or
     /// the cast to this interface fails at run time.
     /// </summary>
-    [Guid("9EF72595-1414-46BF-B4BB-B0DA133C893C"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("9EF72595-1414-46BF-B4BB-B0DA133C893C"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IFaultEntity
     {
         /// <summary>

@@ -8,7 +8,7 @@ namespace LanroLio
     /// Members are called by DispId through the runtime, so the numbers must stay as the
     /// application defines them.
     /// </summary>
-    [ComImport, Guid("83A33D75-27C5-11CE-BFD4-00400513BB57"), TypeLibType((short) 0x1050)]
+    [ComImport, Guid("83A33D75-27C5-11CE-BFD4-00400513BB57"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden)]
     public interface IFeatMgrView
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that RefAxisClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("0A3F372A-CE7A-4560-B596-7AD60715A7DA"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("0A3F372A-CE7A-4560-B596-7AD60715A7DA"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IRefAxis
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that RefAxisFeatureDataClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("CF1C7B51-9938-4BED-BD09-D6426AC23EE2"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("CF1C7B51-9938-4BED-BD09-D6426AC23EE2"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IRefAxisFeatureData
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that RefPlaneClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("94D86D23-098C-4041-8716-1370490AC081"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("94D86D23-098C-4041-8716-1370490AC081"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IRefPlane
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

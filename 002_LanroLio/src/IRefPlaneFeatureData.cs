@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that RefPlaneFeatureDataClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("E81C8EA2-2849-443B-87C8-04DB73AD7ADC"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("E81C8EA2-2849-443B-87C8-04DB73AD7ADC"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IRefPlaneFeatureData
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

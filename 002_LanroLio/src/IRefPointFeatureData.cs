@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that RefPointFeatureDataClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("9D7C7109-A1D6-4CE6-B0F2-E897F1167077"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("9D7C7109-A1D6-4CE6-B0F2-E897F1167077"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IRefPointFeatureData
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that ReferenceCurveClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("DD43C41D-F16D-4133-9B16-72EE53EA060B"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("DD43C41D-F16D-4133-9B16-72EE53EA060B"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IReferenceCurve
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

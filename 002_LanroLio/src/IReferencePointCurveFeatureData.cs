@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that ReferencePointCurveFeatureDataClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("5041F2A8-F126-418B-AC03-B415CF732F2C"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("5041F2A8-F126-418B-AC03-B415CF732F2C"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IReferencePointCurveFeatureData
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that ReplaceFaceFeatureDataClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("01AED45E-80AC-43E0-AA1A-DBC0686044DC"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("01AED45E-80AC-43E0-AA1A-DBC0686044DC"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IReplaceFaceFeatureData
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

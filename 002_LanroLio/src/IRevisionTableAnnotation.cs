@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that RevisionTableAnnotationClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("92AB3C8E-F969-45DB-A762-8DC4BD883B36"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("92AB3C8E-F969-45DB-A762-8DC4BD883B36"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IRevisionTableAnnotation
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x30002)]

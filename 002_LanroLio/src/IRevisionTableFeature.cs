@@ -7,7 +7,7 @@ namespace LanroLio
     /// <summary>
     /// The members that RevisionTableFeatureClass implements, with its DispIds, marshalling and order.
     /// </summary>
-    [Guid("C8DD9E77-42E6-4E56-A908-F22998EC66F8"), TypeLibType((short) 0x1050), ComImport]
+    [Guid("C8DD9E77-42E6-4E56-A908-F22998EC66F8"), TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FHidden), ComImport]
     public interface IRevisionTableFeature
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]

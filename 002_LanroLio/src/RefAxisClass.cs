@@ -7,7 +7,7 @@ namespace LanroLio
     /// COM coclass with no body of its own; every member is extern and dispatched by its DispId, so
     /// DispIds must match the type library.
     /// </summary>
-    [ComImport, Guid("83A33D87-27C5-11CE-BFD4-00400513BB57"), ClassInterface(ClassInterfaceType.None), TypeLibType((short)2)]
+    [ComImport, Guid("83A33D87-27C5-11CE-BFD4-00400513BB57"), ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class RefAxisClass : IRefAxis, RefAxis
     {
         [DispId(1)]

@@ -7,7 +7,7 @@ namespace LanroLio
     /// Selection members come in pairs: variant-based for late binding and I-prefixed typed ones
     /// taking an explicit count.
     /// </summary>
-    [ComImport, Guid("0D7DD9CB-1536-4ADE-A97C-D2C70B0809BF"), ClassInterface(ClassInterfaceType.None), TypeLibType((short)2)]
+    [ComImport, Guid("0D7DD9CB-1536-4ADE-A97C-D2C70B0809BF"), ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class RefAxisFeatureDataClass : IRefAxisFeatureData, RefAxisFeatureData
     {
         /// <summary>

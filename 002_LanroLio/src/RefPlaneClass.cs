@@ -7,7 +7,7 @@ namespace LanroLio
     /// Members bind by DispId; the gaps in the numbering are part of the type library, not to be
     /// closed up.
     /// </summary>
-    [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType((short)2), Guid("83A33D85-27C5-11CE-BFD4-00400513BB57")]
+    [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("83A33D85-27C5-11CE-BFD4-00400513BB57")]
     public class RefPlaneClass : IRefPlane, RefPlane
     {
         [DispId(1)]

@@ -6,7 +6,7 @@ namespace LanroLio
     /// <summary>
     /// Same access pattern as the axis data, but with DispIds 11 to 13 for the selection calls.
     /// </summary>
-    [ComImport, Guid("5EE2BF86-C159-4DCB-944A-99ACC772679E"), ClassInterface(ClassInterfaceType.None), TypeLibType((short)2)]
+    [ComImport, Guid("5EE2BF86-C159-4DCB-944A-99ACC772679E"), ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class RefPlaneFeatureDataClass : IRefPlaneFeatureData, RefPlaneFeatureData
     {
         [DispId(1)]

@@ -6,7 +6,7 @@ namespace LanroLio
     /// <summary>
     /// Exposes only the point itself, as a MathPoint.
     /// </summary>
-    [ComImport, TypeLibType((short)2), Guid("F5E056B0-9FE6-4D5B-8BB6-0E2D53D99FA5"), ClassInterface(ClassInterfaceType.None)]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("F5E056B0-9FE6-4D5B-8BB6-0E2D53D99FA5"), ClassInterface(ClassInterfaceType.None)]
     public class RefPointClass : IRefPoint, RefPoint
     {
         [DispId(1)]

@@ -6,7 +6,7 @@ namespace LanroLio
     /// <summary>
     /// Selection DispIds here are 8 to 10; each class has its own numbering.
     /// </summary>
-    [ComImport, TypeLibType((short)2), Guid("22245747-0420-4D86-9171-750E6F32C1A8"), ClassInterface(ClassInterfaceType.None)]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("22245747-0420-4D86-9171-750E6F32C1A8"), ClassInterface(ClassInterfaceType.None)]
     public class RefPointFeatureDataClass : IRefPointFeatureData, RefPointFeatureData
     {
         [DispId(1)]

@@ -6,7 +6,7 @@ namespace LanroLio
     /// <summary>
     /// Segments are walked as a cursor: GetFirstSegment starts it and GetNextSegment advances it.
     /// </summary>
-    [ComImport, TypeLibType((short)2), ClassInterface(ClassInterfaceType.None), Guid("83A33DA4-27C5-11CE-BFD4-00400513BB57")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), Guid("83A33DA4-27C5-11CE-BFD4-00400513BB57")]
     public class ReferenceCurveClass : IReferenceCurve, ReferenceCurve
     {
         /// <summary>

@@ -7,7 +7,7 @@ namespace LanroLio
     /// AccessSelections here takes typed ModelDoc2 and Component2, and there is no IDispatch
     /// variant.
     /// </summary>
-    [ComImport, ClassInterface(ClassInterfaceType.None), Guid("1F440727-3A73-4128-8DA9-D20BAF341BBC"), TypeLibType((short)2)]
+    [ComImport, ClassInterface(ClassInterfaceType.None), Guid("1F440727-3A73-4128-8DA9-D20BAF341BBC"), TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class ReferencePointCurveFeatureDataClass : IReferencePointCurveFeatureData, ReferencePointCurveFeatureData
     {
         [DispId(1)]

@@ -7,7 +7,7 @@ namespace LanroLio
     /// IAccessSelections has DispId 1 here, ahead of AccessSelections, so the order differs from
     /// the other feature data classes.
     /// </summary>
-    [ComImport, TypeLibType((short)2), Guid("489F09C4-02DB-4E6B-A787-094BAF521EE3"), ClassInterface(ClassInterfaceType.None)]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("489F09C4-02DB-4E6B-A787-094BAF521EE3"), ClassInterface(ClassInterfaceType.None)]
     public class ReplaceFaceFeatureDataClass : IReplaceFaceFeatureData, ReplaceFaceFeatureData
     {
         [DispId(1)]

@@ -7,7 +7,7 @@ namespace LanroLio
     /// DispIds in the 0x30000 range identify these members in the type library; do not renumber
     /// them.
     /// </summary>
-    [ComImport, Guid("1A19C5DC-3113-447C-9CAA-2CEE14A1D7BA"), ClassInterface(ClassInterfaceType.None), TypeLibType((short)2)]
+    [ComImport, Guid("1A19C5DC-3113-447C-9CAA-2CEE14A1D7BA"), ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate)]
     public class RevisionTableAnnotationClass : IRevisionTableAnnotation, RevisionTableAnnotation
     {
         [DispId(0x30002)]

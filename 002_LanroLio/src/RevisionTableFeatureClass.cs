@@ -6,7 +6,7 @@ namespace LanroLio
     /// <summary>
     /// Wraps a revision table feature and its table annotations.
     /// </summary>
-    [ComImport, TypeLibType((short)2), Guid("DA0D8D86-5C82-455F-92DD-223A79C29518"), ClassInterface(ClassInterfaceType.None)]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("DA0D8D86-5C82-455F-92DD-223A79C29518"), ClassInterface(ClassInterfaceType.None)]
     public class RevisionTableFeatureClass : IRevisionTableFeature, RevisionTableFeature
     {
         [DispId(1)]

@@ -5,7 +5,7 @@ namespace LanroLio
 {
   #region Enum EnumCoEdgesClass
   // CoClass: EnumCoEdgesClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33D62-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -49,7 +49,7 @@ namespace LanroLio
 
   #region Enum EnumComponents2Class
   // CoClass: EnumComponents2Class
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("FD27DA22-03E0-4DB9-82DA-FCF94B11A2FE")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -94,7 +94,7 @@ namespace LanroLio
 
   #region Enum EnumComponentsClass
   // CoClass: EnumComponentsClass
-  [TypeLibType((short)18)]
+  [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FCanCreate)]
   [Guid("51EFB945-D449-11D3-AEBE-00C04F683CBA")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -128,7 +128,7 @@ namespace LanroLio
 
   #region Enum EnumCurvesClass
   // CoClass: EnumCurvesClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("5B57E3BD-7139-11D3-AEA2-00C04F683CBA")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -162,7 +162,7 @@ namespace LanroLio
 
   #region Enum EnumDisplayDimensionsClass
   // CoClass: EnumDisplayDimensionsClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33DAC-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -192,7 +192,7 @@ namespace LanroLio
 
   #region Enum EnumDocuments2Class
   // CoClass: EnumDocuments2Class
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("FCE9FE1B-A6B2-4AB9-817D-D49F14E7F783")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -226,7 +226,7 @@ namespace LanroLio
 
   #region Enum EnumDocumentsClass
   // CoClass: EnumDocumentsClass
-  [TypeLibType((short)18)]
+  [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33DB4-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -256,7 +256,7 @@ namespace LanroLio
 
   #region Enum EnumDrSectionsClass
   // CoClass: EnumDrSectionsClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("585A6A16-E95B-11D3-AEBC-00C04F603FAF")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -290,7 +290,7 @@ namespace LanroLio
 
   #region Enum EnumEdgesClass
   // CoClass: EnumEdgesClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33D60-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -320,7 +320,7 @@ namespace LanroLio
 
   #region Enum EnumFaces2Class
   // CoClass: EnumFaces2Class
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("5F269D24-E7A6-45B4-8850-15983215B0FE")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -355,7 +355,7 @@ namespace LanroLio
 
   #region Enum EnumFacesClass
   // CoClass: EnumFacesClass
-  [TypeLibType((short)18)]
+  [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33D5C-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -385,7 +385,7 @@ namespace LanroLio
 
   #region Enum EnumLoops2Class
   // CoClass: EnumLoops2Class
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("BAA5C9A5-CCE2-44D7-979A-88C1720F82AA")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -415,7 +415,7 @@ namespace LanroLio
 
   #region Enum EnumLoopsClass
   // CoClass: EnumLoopsClass
-  [TypeLibType((short)18)]
+  [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33D5E-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -445,7 +445,7 @@ namespace LanroLio
 
   #region Enum EnumModelViewsClass
   // CoClass: EnumModelViewsClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33DB2-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -480,7 +480,7 @@ namespace LanroLio
 
   #region Enum EnumSketchHatchesClass
   // CoClass: EnumSketchHatchesClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("54729B8F-4086-11D3-AE9B-00C04F683CBA")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -510,7 +510,7 @@ namespace LanroLio
 
   #region Enum EnumSketchPointsClass
   // CoClass: EnumSketchPointsClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33DCE-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
@@ -544,7 +544,7 @@ namespace LanroLio
 
   #region Enum EnumSketchSegmentsClass
   // CoClass: EnumSketchSegmentsClass
-  [TypeLibType((short)2)]
+  [TypeLibType(TypeLibTypeFlags.FCanCreate)]
   [Guid("83A33DF0-27C5-11CE-BFD4-00400513BB57")]
   [ClassInterface(ClassInterfaceType.None)]
   [ComImport]
